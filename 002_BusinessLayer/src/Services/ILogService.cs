@@ -1,0 +1,7 @@
+namespace BusinessLayer.Services
+{
+    public interface ILogService
+    {
+        void Log(string message);
+    }
+}

@@ -1,0 +1,9 @@
+using System.Threading.Tasks;
+
+namespace BusinessLayer.Services
+{
+    public interface ISmsService
+    {
+        Task SendSms();
+    }
+}

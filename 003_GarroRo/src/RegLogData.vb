@@ -1,0 +1,7 @@
+Partial Class RegLogData
+
+    Partial Class RegLogDataTable
+
+    End Class
+
+End Class

@@ -1,0 +1,2 @@
+Partial Class UserRolesData
+End Class
