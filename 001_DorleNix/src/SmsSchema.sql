@@ -9,9 +9,9 @@ CREATE TABLE SmsConfig (
 CREATE TABLE SmsLog (
     Id int IDENTITY(1,1) PRIMARY KEY,
     Mobile nvarchar(50) NULL,
-    Message nvarchar(max) NULL,
+    Message nvarchar(4000) NULL,
     SendDate nvarchar(50) NULL,
     Status nvarchar(10) NULL,
     ResultId nvarchar(100) NULL,
-    ResultMessage nvarchar(max) NULL
+    ResultMessage nvarchar(4000) NULL
 );
