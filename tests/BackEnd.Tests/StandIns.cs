@@ -77,3 +77,38 @@ namespace BackEnd.Tests
         }
     }
 }
+
+namespace BackEnd.Tests
+{
+    /// <summary>
+    /// Both stand-ins, with this process's HttpClient sent through the gateway and Mono trusting
+    /// its CA in a scratch store (XDG_CONFIG_HOME), as start.sh sets them up for the service.
+    /// </summary>
+    public class StandIns : IDisposable
+    {
+        public readonly SqlServerStandIn Sql = new SqlServerStandIn();
+        public readonly GatewayStandIn Gateway = new GatewayStandIn();
+
+        public StandIns()
+        {
+            Environment.SetEnvironmentVariable("XDG_CONFIG_HOME", Path.Combine(Gateway.Folder, "config"));
+            var sync = Process.Start(new ProcessStartInfo("cert-sync", "--quiet --user \"" + Path.Combine(Gateway.Folder, "ca.crt") + "\"") { UseShellExecute = false });
+            sync.WaitForExit();
+            Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" + Gateway.Port);
+            Environment.SetEnvironmentVariable("https_proxy", "http://127.0.0.1:" + Gateway.Port);
+        }
+
+        public void Dispose()
+        {
+            Sql.Dispose();
+            Gateway.Dispose();
+        }
+    }
+
+    public class GatewayStandIn : StandIn
+    {
+        public GatewayStandIn() : base("SmsGateway", "--ca ca.crt")
+        {
+        }
+    }
+}
