@@ -3,7 +3,6 @@
 // real rows and counts. It answers only what the project's SqlClient callers send: PRELOGIN
 // without encryption, LOGIN7, SQL batches and sp_executesql calls.
 // Usage: dotnet SqlServer.dll [--port 1433] [--db file.sqlite] [script.sql ...]
-using System.Data;
 using System.Globalization;
 using System.Net;
 using System.Net.Sockets;
@@ -382,8 +381,8 @@ class TdsSession
                 else
                 {
                     var verb = Regex.Match(sql, @"^\s*(\w+)").Groups[1].Value.ToUpperInvariant();
-                    var command_ = verb switch { "INSERT" => 0xC3, "UPDATE" => 0xC5, "DELETE" => 0xC4, _ => 0 };
-                    Done((ushort)((command_ == 0 ? 0 : 0x0010) | more), (ushort)command_, Math.Max(reader.RecordsAffected, 0), doneToken);
+                    var current = verb switch { "INSERT" => 0xC3, "UPDATE" => 0xC5, "DELETE" => 0xC4, _ => 0 };
+                    Done((ushort)((current == 0 ? 0 : 0x0010) | more), (ushort)current, Math.Max(reader.RecordsAffected, 0), doneToken);
                 }
             }
             catch (Exception e) when (e is SqliteException || e is FormatException || e is InvalidCastException)
