@@ -49,7 +49,8 @@ namespace BackEnd.Tests
 
         internal static string ReadLog(string dir)
         {
-            return string.Join("\n", Directory.GetFiles(Path.Combine(dir, "Logs")).Select(File.ReadAllText));
+            var logs = Path.Combine(dir, "Logs");
+            return Directory.Exists(logs) ? string.Join("\n", Directory.GetFiles(logs).Select(File.ReadAllText)) : "";
         }
 
         [Fact]

@@ -59,7 +59,7 @@ namespace BackEnd.Tests
         private List<string[]> ReadRows()
         {
             var rows = new List<string[]>();
-            using (var connection = new System.Data.SqlClient.SqlConnection($"Data Source=127.0.0.1,{_standIns.Sql.Port};Initial Catalog=Sms;Uid=sa;Password=pw"))
+            using (var connection = new System.Data.SqlClient.SqlConnection(_standIns.Sql.ConnectionString))
             using (var command = new System.Data.SqlClient.SqlCommand("SELECT Status, ResultId, ResultMessage FROM SmsLog ORDER BY Id", connection))
             {
                 connection.Open();

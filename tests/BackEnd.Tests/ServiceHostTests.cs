@@ -28,8 +28,7 @@ namespace BackEnd.Tests
             };
             start.EnvironmentVariables["MONO_IOMAP"] = "all";
             var service = Process.Start(start);
-            Func<string> log = () => string.Join("\n", Directory.Exists(Path.Combine(dir, "Logs"))
-                ? Directory.GetFiles(Path.Combine(dir, "Logs")).Select(File.ReadAllText) : new string[0]);
+            Func<string> log = () => BusinessLayerTests.ReadLog(dir);
             try
             {
                 Assert.True(TestFolder.WaitFor(() => log().Contains("AppSettings.json File Not Exist"), 25000), log());

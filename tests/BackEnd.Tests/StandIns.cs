@@ -12,6 +12,7 @@ namespace BackEnd.Tests
         private readonly Process _process;
         public readonly int Port = FreePort();
         public readonly string Folder = TestFolder.New();
+        public readonly System.Collections.Generic.List<string> Output = new System.Collections.Generic.List<string>();
 
         protected StandIn(string name, string arguments)
         {
@@ -34,8 +35,6 @@ namespace BackEnd.Tests
                 throw new InvalidOperationException(name + " did not start: " + string.Join("\n", Output));
             }
         }
-
-        public readonly System.Collections.Generic.List<string> Output = new System.Collections.Generic.List<string>();
 
         public static string RepositoryRoot()
         {
@@ -66,9 +65,11 @@ namespace BackEnd.Tests
         {
         }
 
+        public string ConnectionString => $"Data Source=127.0.0.1,{Port};Initial Catalog=Sms;Uid=sa;Password=pw";
+
         public void Run(string sql)
         {
-            using (var connection = new System.Data.SqlClient.SqlConnection($"Data Source=127.0.0.1,{Port};Initial Catalog=Sms;Uid=sa;Password=pw"))
+            using (var connection = new System.Data.SqlClient.SqlConnection(ConnectionString))
             using (var command = new System.Data.SqlClient.SqlCommand(sql, connection))
             {
                 connection.Open();
