@@ -21,7 +21,7 @@ namespace BusinessLayer.Services.SmsApi
         {
             _configModel = configModel;
             _model = model;
-            Url = "http://rest.ippanel.com/v1/messages";
+            Url = "https://rest.ippanel.com/v1/messages";
 
         }
 
@@ -31,7 +31,7 @@ namespace BusinessLayer.Services.SmsApi
         /// </summary>
         public EsfahanSmsClass()
         {
-            Url = "http://rest.ippanel.com/v1/messages";
+            Url = "https://rest.ippanel.com/v1/messages";
         }
 
         public async Task<ResultCommand<EsfahanSmsResponseDto>> SendSms()
