@@ -60,7 +60,7 @@ namespace BackEnd.Tests
                 new KavehNegarClass(Config, Row).Url);
             Assert.Equal("http://sms.fentedor-mehr.com/api/sms/SendJson?signature=KEY1&mobiles=0912%20345&from=3000&message=salam%20%26%20bye",
                 new FentedorMehrClass(Config, Row).Url);
-            Assert.Equal("https://niksms.com/fa/publicapi/ptpSms?username=user&password=pa&ss&senderNumber=3000&numbers=0912%20345&sendType=1&message=salam%20%26%20bye",
+            Assert.Equal("https://niksms.com/fa/publicapi/ptpSms?username=user&password=pa%26ss&senderNumber=3000&numbers=0912%20345&sendType=1&message=salam%20%26%20bye",
                 new NikSmsClass(Config, Row).Url);
             Assert.Equal(new NikSmsClass(Config, Row).Url, new NikSmsClass("user", "pa&ss", "3000", "0912 345", "salam & bye").Url);
             Assert.Equal("http://login.parsgreen.com/UrlService/sendSMS.ashx?signature=KEY1&mobiles=0912%20345&from=3000&message=salam%20%26%20bye",

@@ -13,15 +13,15 @@ namespace BusinessLayer.Services.SmsApi
         public string Url { get; set; }
         public NikSmsClass(ConfigModel configModel,SmsLogModel model)
         {
-            // The password is added without escaping, unlike the other parameters, so reserved
-            // characters in it would change the query.
-            Url = "https://niksms.com/fa/publicapi/ptpSms?username=" + Uri.EscapeDataString(configModel.UserName ?? string.Empty) + "&password=" + configModel.Password + "&senderNumber=" + Uri.EscapeDataString(configModel.Number ?? string.Empty) + "&numbers=" + Uri.EscapeDataString(model.Mobile ?? string.Empty) + "&sendType=1&message=" + Uri.EscapeDataString(model.Message ?? string.Empty);
+            // Every parameter, the password included, is escaped so reserved
+            // characters in it cannot change the query.
+            Url = "https://niksms.com/fa/publicapi/ptpSms?username=" + Uri.EscapeDataString(configModel.UserName ?? string.Empty) + "&password=" + Uri.EscapeDataString(configModel.Password ?? string.Empty) + "&senderNumber=" + Uri.EscapeDataString(configModel.Number ?? string.Empty) + "&numbers=" + Uri.EscapeDataString(model.Mobile ?? string.Empty) + "&sendType=1&message=" + Uri.EscapeDataString(model.Message ?? string.Empty);
             _model = model;
             _configModel = configModel;
         }
         public NikSmsClass(string userName, string password, string number, string mobile, string message)
         {
-            Url = "https://niksms.com/fa/publicapi/ptpSms?username=" + Uri.EscapeDataString(userName ?? string.Empty) + "&password=" + password + "&senderNumber=" + Uri.EscapeDataString(number ?? string.Empty) + "&numbers=" + Uri.EscapeDataString(mobile ?? string.Empty) + "&sendType=1&message=" + Uri.EscapeDataString(message ?? string.Empty);
+            Url = "https://niksms.com/fa/publicapi/ptpSms?username=" + Uri.EscapeDataString(userName ?? string.Empty) + "&password=" + Uri.EscapeDataString(password ?? string.Empty) + "&senderNumber=" + Uri.EscapeDataString(number ?? string.Empty) + "&numbers=" + Uri.EscapeDataString(mobile ?? string.Empty) + "&sendType=1&message=" + Uri.EscapeDataString(message ?? string.Empty);
         }
 
     }
