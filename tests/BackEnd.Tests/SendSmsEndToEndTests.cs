@@ -54,6 +54,7 @@ namespace BackEnd.Tests
             }
             Assert.Equal(new[] { "0", refusedId }, rows[1].Take(2));
             Assert.StartsWith(refusedMessage, rows[1][2]);
+            Assert.DoesNotContain("KEY", rows[1][2]);
         }
 
         private List<string[]> ReadRows()
