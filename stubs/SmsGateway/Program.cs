@@ -149,7 +149,7 @@ string Accept(string provider, string recipient, string text)
                 ["date"] = DateTimeOffset.UtcNow.ToUnixTimeSeconds(), ["cost"] = ok ? 120 : 0
             };
             var result = new JsonObject { ["status"] = ok ? 200 : 411, ["message"] = ok ? "تایید شد" : reason };
-            return (200, json, new JsonObject { ["result"] = result, ["entries"] = new JsonArray(entry) }.ToJsonString());
+            return (200, json, new JsonObject { ["result"] = result, ["entries"] = ok ? new JsonArray(entry) : null }.ToJsonString());
         }
         case "sms.fentedor-mehr.com" when url.AbsolutePath == "/api/sms/SendJson":
         {

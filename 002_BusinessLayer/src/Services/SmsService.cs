@@ -118,9 +118,8 @@ namespace BusinessLayer.Services
                                 {
                                     model.ResultMessage = kNResult.result != null ? kNResult.result.message : kNResult.entries[0].statustext;
                                     // When result is present with a status other than 200,
-                                    // entries[0] is still read; a null or empty entries list
-                                    // throws here and ends the whole run in the outer catch.
-                                    if (kNResult.result?.status == 200 || kNResult.entries[0].status == 1)
+                                    // entries[0] is read only if the entries list has items.
+                                    if (kNResult.result?.status == 200 || kNResult.entries?.Count > 0 && kNResult.entries[0].status == 1)
                                     {
                                         // Only status "1" takes a row out of the pending set;
                                         // every failure keeps "0", so the message is tried again
