@@ -144,28 +144,28 @@ namespace BusinessLayer.Services
 
                             break;
                         case "2":
-                            var amService = new FentedorMehrClass(config, model);
-                            var amSmsResult = await sendSmsClass.SendSms<System.Collections.Generic.List<FentedorMehrResponse>>(amService.Url);
-                            _logService.Log($"Url :{HideSecrets(amService.Url, config)}{"----"}Send Result :  {sendSmsClass.ResultError}{"----"}{DateTime.Now}");
-                            if (amSmsResult.IsSuccess)
+                            var fmService = new FentedorMehrClass(config, model);
+                            var fmSmsResult = await sendSmsClass.SendSms<System.Collections.Generic.List<FentedorMehrResponse>>(fmService.Url);
+                            _logService.Log($"Url :{HideSecrets(fmService.Url, config)}{"----"}Send Result :  {sendSmsClass.ResultError}{"----"}{DateTime.Now}");
+                            if (fmSmsResult.IsSuccess)
                             {
-                                var amResults = amSmsResult.Data;
+                                var fmResults = fmSmsResult.Data;
                                 // An empty Code counts as a failed connection, even though the
                                 // reply parsed.
-                                if (amResults.Count > 0 && !string.IsNullOrEmpty(amResults[0].Code))
+                                if (fmResults.Count > 0 && !string.IsNullOrEmpty(fmResults[0].Code))
                                 {
-                                    var amResult = amResults[0];
-                                    model.ResultMessage = amResult.Message;
+                                    var fmResult = fmResults[0];
+                                    model.ResultMessage = fmResult.Message;
                                     // For this provider, Status 0 means accepted; any other value
                                     // is saved as the ResultId.
-                                    if (amResult.Status == 0)
+                                    if (fmResult.Status == 0)
                                     {
                                         model.Status = "1";
-                                        model.ResultId = amResult.Code;
+                                        model.ResultId = fmResult.Code;
                                     }
                                     else
                                     {
-                                        model.ResultId = amResult.Status.ToString();
+                                        model.ResultId = fmResult.Status.ToString();
                                     }
                                 }
                                 else
@@ -175,7 +175,7 @@ namespace BusinessLayer.Services
                             }
                             else
                             {
-                                model.ResultMessage = amSmsResult.Message;
+                                model.ResultMessage = fmSmsResult.Message;
                             }
 
                             break;
