@@ -20,9 +20,9 @@ namespace BusinessLayer.Services
         }
 
         /// <summary>
-        /// Masks the API key and password (the password also as escaped in a query) wherever they
-        /// appear in a URL before it is logged; empty values are skipped because replacing "" would
-        /// throw.
+        /// Masks the API key and password, as given and as escaped in a query, wherever they appear
+        /// in a URL or message before it is logged or saved; empty values are skipped because
+        /// replacing "" would throw.
         /// </summary>
         private static string HideSecrets(string url, ConfigModel config)
         {
@@ -31,7 +31,7 @@ namespace BusinessLayer.Services
                 return null;
             }
 
-            foreach (var secret in new[] { config.ApiKey, config.Password, Uri.EscapeDataString(config.Password ?? string.Empty) })
+            foreach (var secret in new[] { config.ApiKey, config.Password, Uri.EscapeDataString(config.ApiKey ?? string.Empty), Uri.EscapeDataString(config.Password ?? string.Empty) })
             {
                 if (!string.IsNullOrEmpty(secret))
                 {
@@ -248,7 +248,7 @@ namespace BusinessLayer.Services
                             }
                             else
                             {
-                                model.ResultMessage = psSmsResult.Message;
+                                model.ResultMessage = HideSecrets(psSmsResult.Message, config);
                             }
 
                             break;

@@ -20,15 +20,6 @@ namespace BusinessLayer.Services.SmsApi
             return value == null ? string.Empty : Uri.EscapeDataString(value);
         }
 
-        private string MaskedUrl()
-        {
-            var start = Url == null ? -1 : Url.IndexOf("signature=", StringComparison.Ordinal);
-            if (start < 0) return Url;
-            start += "signature=".Length;
-            var end = Url.IndexOf('&', start);
-            return Url.Substring(0, start) + "***" + (end < 0 ? string.Empty : Url.Substring(end));
-        }
-
         public async Task<ResultCommand<List<ParsGreenResponseDto>>> SendSms()
         {
             string responseBody = string.Empty;
@@ -50,7 +41,7 @@ namespace BusinessLayer.Services.SmsApi
             {
                 return new ResultCommand<List<ParsGreenResponseDto>>
                 {
-                    Message = "Url->" + MaskedUrl() + "Response ->" + responseBody + Environment.NewLine + "Exception ->" + e,
+                    Message = "Url->" + Url + "Response ->" + responseBody + Environment.NewLine + "Exception ->" + e,
                     IsSuccess = false,
                     Data = null
                 };
