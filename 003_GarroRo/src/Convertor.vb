@@ -14,6 +14,7 @@ Public Class Convertor
         Dim O As Integer
         Dim k As Integer
         Dim NextChar As Integer
+        Dim PrevLen As Integer
         Dim LastChar, LastChar2, LastChar3 As Integer
         Dim TmpString As String
         ' The padding spaces make the first and last real characters see a space as their
@@ -30,6 +31,7 @@ Public Class Convertor
         For k = O To 1 Step -1
             ' Asc maps each character through the current ANSI code page, so these Case values
             ' match only under the code page they were written for.
+            PrevLen = Len(TmpString)
             Select Case Asc(Mid(WinStr, k, 1))
                 Case 198
                     TmpString = TmpString & Chr(142)
@@ -39,8 +41,8 @@ Public Class Convertor
                     TmpString = TmpString & Chr(143)
 
                 ' inClass is 0 when the character handled just before, which is the one after in
-                ' the text, was a space. Otherwise it is 1. That choice picks between the two
-                ' output codes.
+                ' the text, was a space or matched no Case. Otherwise it is 1. That choice picks
+                ' between the two output codes.
                 Case 129
                     If inClass = 0 Then
                         TmpString = TmpString & Chr(148)
@@ -308,8 +310,10 @@ Public Class Convertor
             If Asc(Mid(WinStr, k, 1)) = 32 Then
                 TmpString = TmpString & " "
                 inClass = 0
-            Else
+            ElseIf Len(TmpString) > PrevLen Then
                 inClass = 1
+            Else
+                inClass = 0
             End If
         Next k
         Return TmpString

@@ -37,6 +37,7 @@ Public Class GarroRoTests
             Dim dos = c.Convert_WinToIranSystemDos("آ")
             Assert.Equal(" " & Chr(141) & " ", dos)
             Assert.Equal(" " & Chr(167) & Chr(168) & " ", c.Convert_WinToIranSystemDos("سس"))
+            Assert.Equal(" " & Chr(167) & " ", c.Convert_WinToIranSystemDos("س."))
             Assert.Equal("ک", c.SetKeyBroad_Win2KeyBrd("ك"))
             Assert.Equal("ك", c.SetKeyBroad_Keybrd2Win("ک"))
             Dim s As Object = ChrW(&H202B) & "abc"
