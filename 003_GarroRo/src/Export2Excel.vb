@@ -1,4 +1,5 @@
 Imports System.IO
+Imports System.Security
 Imports Syncfusion.Drawing
 Imports Syncfusion.Windows.Forms
 Imports Syncfusion.Windows.Forms.Grid.Grouping
@@ -9,14 +10,14 @@ Public Class Export2Excel
     Dim _date As Date
     Public Sub ExportExcelWorkBookXML(ByVal dst As DataSet, ByVal ExportPath As String, Optional OverWrite As Boolean = False)
 
-        ' An existing file is deleted only when OverWrite is True; otherwise the method returns
+        ' An existing file is deleted only when OverWrite is True; otherwise the method throws
         ' without writing anything.
         If File.Exists(ExportPath) Then
             If OverWrite Then
                 File.Delete(ExportPath)
             Else
                 Dim ex As New Exception("The file: " & ExportPath & " currently exists." & vbCrLf & "Please modify the 'OverWrite' property to fix this, or delete the file.")
-                Exit Sub
+                Throw ex
             End If
         End If
         Dim w As New StreamWriter(ExportPath)
@@ -75,7 +76,7 @@ Public Class Export2Excel
         Dim row As DataRow
 
         ' Create the worksheet
-        w.Write(vbTab & "<Worksheet ss:Name=""" & tbl.TableName & """>" & vbNewLine)
+        w.Write(vbTab & "<Worksheet ss:Name=""" & SecurityElement.Escape(tbl.TableName) & """>" & vbNewLine)
         ' ExpandedRowCount adds one for the header row, so a table with 10 data rows declares 11.
         w.Write(vbTab & vbTab & "<Table ss:ExpandedColumnCount=""" & tbl.Columns.Count & """ ss:ExpandedRowCount=""" & tbl.Rows.Count + 1 & """ x:FullColumns=""1"" x:FullRows=""1"">" & vbNewLine)
 
@@ -89,7 +90,7 @@ Public Class Export2Excel
         ' Add a bolded header row
         w.Write(vbTab & vbTab & vbTab & "<Row>" & vbNewLine)
         For Each col In tbl.Columns
-            w.Write(vbTab & vbTab & vbTab & vbTab & "<Cell ss:StyleID=""sColHeader""><Data ss:Type=""String"">" & col.ColumnName & "</Data></Cell>" & vbNewLine)
+            w.Write(vbTab & vbTab & vbTab & vbTab & "<Cell ss:StyleID=""sColHeader""><Data ss:Type=""String"">" & SecurityElement.Escape(col.ColumnName) & "</Data></Cell>" & vbNewLine)
         Next
         w.Write(vbTab & vbTab & vbTab & "</Row>" & vbNewLine)
 
@@ -99,7 +100,7 @@ Public Class Export2Excel
             For Each col In tbl.Columns
                 ' Both the style and the data type are chosen from the column's type, so every
                 ' cell in a column is formatted the same way.
-                w.Write(vbTab & vbTab & vbTab & vbTab & "<Cell ss:StyleID=""" & GetExcelColumnStyle(col, "Style") & """><Data ss:Type=""" & GetExcelColumnStyle(col, "Type") & """>" & row.Item(col) & "</Data></Cell>" & vbNewLine)
+                w.Write(vbTab & vbTab & vbTab & vbTab & "<Cell ss:StyleID=""" & GetExcelColumnStyle(col, "Style") & """><Data ss:Type=""" & GetExcelColumnStyle(col, "Type") & """>" & SecurityElement.Escape(row.Item(col) & "") & "</Data></Cell>" & vbNewLine)
             Next
             w.Write(vbTab & vbTab & vbTab & "</Row>" & vbNewLine)
         Next

@@ -61,13 +61,14 @@ Public Class GarroRoTests
         Dim t = ds.Tables.Add("Sheet")
         t.Columns.Add("Name", GetType(String))
         t.Columns.Add("Amount", GetType(Integer))
-        t.Rows.Add("ab", 5)
+        t.Rows.Add("a & b", 5)
         Dim file = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".xml")
         Call New Export2Excel().ExportExcelWorkBookXML(ds, file)
         Dim xml = System.Xml.Linq.XDocument.Load(file).ToString()
         Assert.Contains("Sheet", xml)
-        Assert.Contains(">ab<", xml)
+        Assert.Contains(">a &amp; b<", xml)
         Assert.Contains(">5<", xml)
+        Assert.Throws(Of Exception)(Sub() Call New Export2Excel().ExportExcelWorkBookXML(ds, file))
     End Sub
 
     <Theory>
