@@ -16,8 +16,7 @@ Public Class Export2Excel
             If OverWrite Then
                 File.Delete(ExportPath)
             Else
-                Dim ex As New Exception("The file: " & ExportPath & " currently exists." & vbCrLf & "Please modify the 'OverWrite' property to fix this, or delete the file.")
-                Throw ex
+                Throw New Exception("The file: " & ExportPath & " currently exists." & vbCrLf & "Please modify the 'OverWrite' property to fix this, or delete the file.")
             End If
         End If
         Dim w As New StreamWriter(ExportPath)
