@@ -305,8 +305,8 @@ Public Class Convertor
                         End If
                     End If
             End Select
-            ' Spaces match no Case, so this is where each one is copied. It is also the only place
-            ' inClass is reset to 0.
+            ' Spaces match no Case, so this is where each one is copied. It is also where
+            ' inClass is reset to 0, after a space or a character that added nothing.
             If Asc(Mid(WinStr, k, 1)) = 32 Then
                 TmpString = TmpString & " "
                 inClass = 0
